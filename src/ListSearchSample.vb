@@ -1,0 +1,7 @@
+Imports Amazon
+Imports Amazon.ECS
+Imports Amazon.ECS.Model
+
+Partial Public Class ListSearchSample
+
+End Class
