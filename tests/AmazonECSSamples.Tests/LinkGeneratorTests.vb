@@ -69,6 +69,20 @@ Public Class LinkGeneratorTests
     End Sub
 
     <Fact>
+    Public Sub TheDirectLinkIsMarkedVisitedUntilTheNextGenerate()
+        Using window As New Window()
+            window.Generate("3150000017", "meintag-21", "HTML (Websites)")
+            window.Click("llDirektlink")
+            Dim link As LinkLabel = CType(window.Field("llDirektlink"), LinkLabel)
+            Assert.True(link.LinkVisited)
+            ' Where no browser can be started, the failure is shown in a box without a caption.
+            Assert.All(window.Messages, Sub(caption) Assert.Equal("", caption))
+            window.Generate("3150000017", "meintag-21", "HTML (Websites)")
+            Assert.False(link.LinkVisited)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub InfoOpensTheInfoDialog()
         Using window As New Window()
             window.Click("btnInfo")

@@ -22,7 +22,7 @@ Friend Class Window
         Click("btnStart")
     End Sub
 
-    ''' <summary>Clicks the button; a timer closes each modal box that opens meanwhile.</summary>
+    ''' <summary>Clicks the button or link; a timer closes each modal box that opens meanwhile.</summary>
     Public Sub Click(ByVal name As String)
         Using closer As New Timer With {.Interval = 200}
             AddHandler closer.Tick, Sub()
@@ -32,7 +32,12 @@ Friend Class Window
                                         Next
                                     End Sub
             closer.Start()
-            CType(Field(name), Button).PerformClick()
+            Dim link As LinkLabel = TryCast(Field(name), LinkLabel)
+            If link Is Nothing Then
+                CType(Field(name), Button).PerformClick()
+            Else
+                GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+            End If
             Application.DoEvents()
         End Using
     End Sub

@@ -105,7 +105,7 @@ Namespace Query
         End Function
 
         Private Shared Function Read(Of T)(ByVal element As XElement) As T
-            Return CType(New XmlSerializer(GetType(T), New XmlRootAttribute(element.Name.LocalName)).Deserialize(element.CreateReader()), T)
+            Return CType(New XmlSerializer(GetType(T)).Deserialize(element.CreateReader()), T)
         End Function
 
         Private Shared Function Invalid(ByVal op As OperationRequest, ByVal value As String, ByVal parameter As String) As AmazonECSException
