@@ -73,8 +73,11 @@ Namespace Query
         ''' <summary>The items whose ASIN or attribute text holds every word of the Keywords.</summary>
         Private Function Search(ByVal request As ItemSearchRequest) As Items
             Dim words() As String = request.Keywords.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
-            Return Page(Catalog.Root.Elements("Item").Where(Function(item) (request.SearchIndex = "Blended" OrElse CStr(item.Element("ItemAttributes").Element("ProductGroup")) = request.SearchIndex) AndAlso
-                words.All(Function(word) SearchText(item).IndexOf(word, StringComparison.OrdinalIgnoreCase) >= 0)))
+            Return Page(Catalog.Root.Elements("Item").Where(Function(item)
+                                                                Dim text As String = SearchText(item)
+                                                                Return (request.SearchIndex = "Blended" OrElse CStr(item.Element("ItemAttributes").Element("ProductGroup")) = request.SearchIndex) AndAlso
+                                                                    words.All(Function(word) text.IndexOf(word, StringComparison.OrdinalIgnoreCase) >= 0)
+                                                            End Function))
         End Function
 
         Private Shared Function SearchText(ByVal item As XElement) As String
@@ -87,8 +90,9 @@ Namespace Query
             Return Page(Catalog.Root.Elements("Item").Where(Function(item) similarASINs.Contains(CStr(item.Element("ASIN")))))
         End Function
 
-        Private Shared Function Page(ByVal found As IEnumerable(Of XElement)) As Items
-            Dim items As New Items With {.TotalResults = found.Count()}
+        Private Shared Function Page(ByVal matches As IEnumerable(Of XElement)) As Items
+            Dim found As List(Of XElement) = matches.ToList()
+            Dim items As New Items With {.TotalResults = found.Count}
             items.TotalPages = (items.TotalResults + PageSize - 1) \ PageSize
             items.Item.AddRange(found.Take(PageSize).Select(Function(e) Read(Of Item)(e)))
             Return items
