@@ -129,6 +129,7 @@ Public Class frmlinkgenerator
             Next
 
         Catch ex As AmazonECSException
+            MessageBox.Show("Der Produkttitel für den Bildlink konnte nicht abgerufen werden." & vbCrLf & ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
         pbFortschritt.Value = 100
