@@ -20,7 +20,7 @@ Partial Public Class SimilarityLookupSample
                 Dim operationRequest As OperationRequest = response.OperationRequest
                 If operationRequest.IsSetHTTPHeaders() Then
                     Console.WriteLine("                HTTPHeaders")
-                    Dim hTTPHeaders As HTTPHeaders = operationRequest.HTTPHeaders
+                    Dim httpHeaders As HTTPHeaders = operationRequest.HTTPHeaders
                 End If
                 If operationRequest.IsSetRequestId() Then
                     Console.WriteLine("                RequestId")
@@ -107,48 +107,48 @@ Partial Public Class SimilarityLookupSample
                         Next asin
                     Next searchResultsMapSearchIndex
                 End If
-                Dim item As List(Of Item) = items.Item
-                For Each item1 As Item In item
+                Dim itemList As List(Of Item) = items.Item
+                For Each item As Item In itemList
                     Console.WriteLine("                Item")
-                    If item1.IsSetAlternateVersions() Then
+                    If item.IsSetAlternateVersions() Then
                         Console.WriteLine("                    AlternateVersions")
-                        Dim alternateVersions As AlternateVersions = item1.AlternateVersions
-                        Dim alternateVersion As List(Of AlternateVersion) = alternateVersions.AlternateVersion
-                        For Each alternateVersion1 As AlternateVersion In alternateVersion
+                        Dim alternateVersions As AlternateVersions = item.AlternateVersions
+                        Dim alternateVersionList As List(Of AlternateVersion) = alternateVersions.AlternateVersion
+                        For Each alternateVersion As AlternateVersion In alternateVersionList
                             Console.WriteLine("                        AlternateVersion")
-                            If alternateVersion1.IsSetASIN() Then
+                            If alternateVersion.IsSetASIN() Then
                                 Console.WriteLine("                            ASIN")
-                                Console.WriteLine("                                {0}", alternateVersion1.ASIN)
+                                Console.WriteLine("                                {0}", alternateVersion.ASIN)
                             End If
-                            If alternateVersion1.IsSetTitle() Then
+                            If alternateVersion.IsSetTitle() Then
                                 Console.WriteLine("                            Title")
-                                Console.WriteLine("                                {0}", alternateVersion1.Title)
+                                Console.WriteLine("                                {0}", alternateVersion.Title)
                             End If
-                            If alternateVersion1.IsSetBinding() Then
+                            If alternateVersion.IsSetBinding() Then
                                 Console.WriteLine("                            Binding")
-                                Console.WriteLine("                                {0}", alternateVersion1.Binding)
+                                Console.WriteLine("                                {0}", alternateVersion.Binding)
                             End If
-                        Next alternateVersion1
+                        Next alternateVersion
                     End If
-                    If item1.IsSetASIN() Then
+                    If item.IsSetASIN() Then
                         Console.WriteLine("                    ASIN")
-                        Console.WriteLine("                        {0}", item1.ASIN)
+                        Console.WriteLine("                        {0}", item.ASIN)
                     End If
-                    If item1.IsSetParentASIN() Then
+                    If item.IsSetParentASIN() Then
                         Console.WriteLine("                    ParentASIN")
-                        Console.WriteLine("                        {0}", item1.ParentASIN)
+                        Console.WriteLine("                        {0}", item.ParentASIN)
                     End If
-                    If item1.IsSetDetailPageURL() Then
+                    If item.IsSetDetailPageURL() Then
                         Console.WriteLine("                    DetailPageURL")
-                        Console.WriteLine("                        {0}", item1.DetailPageURL)
+                        Console.WriteLine("                        {0}", item.DetailPageURL)
                     End If
-                    If item1.IsSetSalesRank() Then
+                    If item.IsSetSalesRank() Then
                         Console.WriteLine("                    SalesRank")
-                        Console.WriteLine("                        {0}", item1.SalesRank)
+                        Console.WriteLine("                        {0}", item.SalesRank)
                     End If
-                    If item1.IsSetSmallImage() Then
+                    If item.IsSetSmallImage() Then
                         Console.WriteLine("                    SmallImage")
-                        Dim smallImage As Image = item1.SmallImage
+                        Dim smallImage As Image = item.SmallImage
                         If smallImage.IsSetURL() Then
                             Console.WriteLine("                        URL")
                             Console.WriteLine("                            {0}", smallImage.URL)
@@ -166,9 +166,9 @@ Partial Public Class SimilarityLookupSample
                             Console.WriteLine("                            {0}", smallImage.IsVerified)
                         End If
                     End If
-                    If item1.IsSetMediumImage() Then
+                    If item.IsSetMediumImage() Then
                         Console.WriteLine("                    MediumImage")
-                        Dim mediumImage As Image = item1.MediumImage
+                        Dim mediumImage As Image = item.MediumImage
                         If mediumImage.IsSetURL() Then
                             Console.WriteLine("                        URL")
                             Console.WriteLine("                            {0}", mediumImage.URL)
@@ -186,9 +186,9 @@ Partial Public Class SimilarityLookupSample
                             Console.WriteLine("                            {0}", mediumImage.IsVerified)
                         End If
                     End If
-                    If item1.IsSetLargeImage() Then
+                    If item.IsSetLargeImage() Then
                         Console.WriteLine("                    LargeImage")
-                        Dim largeImage As Image = item1.LargeImage
+                        Dim largeImage As Image = item.LargeImage
                         If largeImage.IsSetURL() Then
                             Console.WriteLine("                        URL")
                             Console.WriteLine("                            {0}", largeImage.URL)
@@ -206,19 +206,19 @@ Partial Public Class SimilarityLookupSample
                             Console.WriteLine("                            {0}", largeImage.IsVerified)
                         End If
                     End If
-                    Dim imageSets As List(Of ImageSets) = item1.ImageSets
-                    For Each imageSets1 As ImageSets In imageSets
+                    Dim imageSetsList As List(Of ImageSets) = item.ImageSets
+                    For Each imageSets As ImageSets In imageSetsList
                         Console.WriteLine("                    ImageSets")
-                        If imageSets1.IsSetMerchantId() Then
+                        If imageSets.IsSetMerchantId() Then
                             Console.WriteLine("                        MerchantId")
-                            Console.WriteLine("                            {0}", imageSets1.MerchantId)
+                            Console.WriteLine("                            {0}", imageSets.MerchantId)
                         End If
-                        Dim imageSet As List(Of ImageSet) = imageSets1.ImageSet
-                        For Each imageSet1 As ImageSet In imageSet
+                        Dim imageSetList As List(Of ImageSet) = imageSets.ImageSet
+                        For Each imageSet As ImageSet In imageSetList
                             Console.WriteLine("                        ImageSet")
-                            If imageSet1.IsSetSwatchImage() Then
+                            If imageSet.IsSetSwatchImage() Then
                                 Console.WriteLine("                            SwatchImage")
-                                Dim swatchImage As Image = imageSet1.SwatchImage
+                                Dim swatchImage As Image = imageSet.SwatchImage
                                 If swatchImage.IsSetURL() Then
                                     Console.WriteLine("                                URL")
                                     Console.WriteLine("                                    {0}", swatchImage.URL)
@@ -236,9 +236,9 @@ Partial Public Class SimilarityLookupSample
                                     Console.WriteLine("                                    {0}", swatchImage.IsVerified)
                                 End If
                             End If
-                            If imageSet1.IsSetSmallImage() Then
+                            If imageSet.IsSetSmallImage() Then
                                 Console.WriteLine("                            SmallImage")
-                                Dim smallImage As Image = imageSet1.SmallImage
+                                Dim smallImage As Image = imageSet.SmallImage
                                 If smallImage.IsSetURL() Then
                                     Console.WriteLine("                                URL")
                                     Console.WriteLine("                                    {0}", smallImage.URL)
@@ -256,9 +256,9 @@ Partial Public Class SimilarityLookupSample
                                     Console.WriteLine("                                    {0}", smallImage.IsVerified)
                                 End If
                             End If
-                            If imageSet1.IsSetThumbnailImage() Then
+                            If imageSet.IsSetThumbnailImage() Then
                                 Console.WriteLine("                            ThumbnailImage")
-                                Dim thumbnailImage As Image = imageSet1.ThumbnailImage
+                                Dim thumbnailImage As Image = imageSet.ThumbnailImage
                                 If thumbnailImage.IsSetURL() Then
                                     Console.WriteLine("                                URL")
                                     Console.WriteLine("                                    {0}", thumbnailImage.URL)
@@ -276,9 +276,9 @@ Partial Public Class SimilarityLookupSample
                                     Console.WriteLine("                                    {0}", thumbnailImage.IsVerified)
                                 End If
                             End If
-                            If imageSet1.IsSetTinyImage() Then
+                            If imageSet.IsSetTinyImage() Then
                                 Console.WriteLine("                            TinyImage")
-                                Dim tinyImage As Image = imageSet1.TinyImage
+                                Dim tinyImage As Image = imageSet.TinyImage
                                 If tinyImage.IsSetURL() Then
                                     Console.WriteLine("                                URL")
                                     Console.WriteLine("                                    {0}", tinyImage.URL)
@@ -296,9 +296,9 @@ Partial Public Class SimilarityLookupSample
                                     Console.WriteLine("                                    {0}", tinyImage.IsVerified)
                                 End If
                             End If
-                            If imageSet1.IsSetMediumImage() Then
+                            If imageSet.IsSetMediumImage() Then
                                 Console.WriteLine("                            MediumImage")
-                                Dim mediumImage As Image = imageSet1.MediumImage
+                                Dim mediumImage As Image = imageSet.MediumImage
                                 If mediumImage.IsSetURL() Then
                                     Console.WriteLine("                                URL")
                                     Console.WriteLine("                                    {0}", mediumImage.URL)
@@ -316,9 +316,9 @@ Partial Public Class SimilarityLookupSample
                                     Console.WriteLine("                                    {0}", mediumImage.IsVerified)
                                 End If
                             End If
-                            If imageSet1.IsSetLargeImage() Then
+                            If imageSet.IsSetLargeImage() Then
                                 Console.WriteLine("                            LargeImage")
-                                Dim largeImage As Image = imageSet1.LargeImage
+                                Dim largeImage As Image = imageSet.LargeImage
                                 If largeImage.IsSetURL() Then
                                     Console.WriteLine("                                URL")
                                     Console.WriteLine("                                    {0}", largeImage.URL)
@@ -336,11 +336,11 @@ Partial Public Class SimilarityLookupSample
                                     Console.WriteLine("                                    {0}", largeImage.IsVerified)
                                 End If
                             End If
-                        Next imageSet1
-                    Next imageSets1
-                    If item1.IsSetItemAttributes() Then
+                        Next imageSet
+                    Next imageSets
+                    If item.IsSetItemAttributes() Then
                         Console.WriteLine("                    ItemAttributes")
-                        Dim itemAttributes As ItemAttributes = item1.ItemAttributes
+                        Dim itemAttributes As ItemAttributes = item.ItemAttributes
                         Dim actor As List(Of String) = itemAttributes.Actor
                         For Each arg As String In actor
                             Console.WriteLine("                        Actor")
@@ -581,16 +581,16 @@ Partial Public Class SimilarityLookupSample
                         End If
                         If itemAttributes.IsSetCPUSpeed() Then
                             Console.WriteLine("                        CPUSpeed")
-                            Dim cPUSpeed As DecimalWithUnits = itemAttributes.CPUSpeed
+                            Dim cpuSpeed As DecimalWithUnits = itemAttributes.CPUSpeed
                         End If
                         If itemAttributes.IsSetCPUType() Then
                             Console.WriteLine("                        CPUType")
                             Console.WriteLine("                            {0}", itemAttributes.CPUType)
                         End If
-                        Dim creator As List(Of Creator) = itemAttributes.Creator
-                        For Each creator1 As Creator In creator
+                        Dim creatorList As List(Of Creator) = itemAttributes.Creator
+                        For Each creator As Creator In creatorList
                             Console.WriteLine("                        Creator")
-                        Next creator1
+                        Next creator
                         If itemAttributes.IsSetCuisine() Then
                             Console.WriteLine("                        Cuisine")
                             Console.WriteLine("                            {0}", itemAttributes.Cuisine)
@@ -896,7 +896,7 @@ Partial Public Class SimilarityLookupSample
                         End If
                         If itemAttributes.IsSetISOEquivalent() Then
                             Console.WriteLine("                        ISOEquivalent")
-                            Dim iSOEquivalent As NonNegativeIntegerWithUnits = itemAttributes.ISOEquivalent
+                            Dim isoEquivalent As NonNegativeIntegerWithUnits = itemAttributes.ISOEquivalent
                         End If
                         If itemAttributes.IsSetIsPreannounce() Then
                             Console.WriteLine("                        IsPreannounce")
@@ -942,22 +942,22 @@ Partial Public Class SimilarityLookupSample
                         If itemAttributes.IsSetLanguages() Then
                             Console.WriteLine("                        Languages")
                             Dim languages As Languages = itemAttributes.Languages
-                            Dim language As List(Of Language) = languages.Language
-                            For Each language1 As Language In language
+                            Dim languageList As List(Of Language) = languages.Language
+                            For Each language As Language In languageList
                                 Console.WriteLine("                            Language")
-                                If language1.IsSetName() Then
+                                If language.IsSetName() Then
                                     Console.WriteLine("                                Name")
-                                    Console.WriteLine("                                    {0}", language1.Name)
+                                    Console.WriteLine("                                    {0}", language.Name)
                                 End If
-                                If language1.IsSetType() Then
+                                If language.IsSetType() Then
                                     Console.WriteLine("                                Type")
-                                    Console.WriteLine("                                    {0}", language1.Type)
+                                    Console.WriteLine("                                    {0}", language.Type)
                                 End If
-                                If language1.IsSetAudioFormat() Then
+                                If language.IsSetAudioFormat() Then
                                     Console.WriteLine("                                AudioFormat")
-                                    Console.WriteLine("                                    {0}", language1.AudioFormat)
+                                    Console.WriteLine("                                    {0}", language.AudioFormat)
                                 End If
-                            Next language1
+                            Next language
                         End If
                         If itemAttributes.IsSetLegalDisclaimer() Then
                             Console.WriteLine("                        LegalDisclaimer")
@@ -1605,18 +1605,18 @@ Partial Public Class SimilarityLookupSample
                         End If
                         If itemAttributes.IsSetWEEETaxValue() Then
                             Console.WriteLine("                        WEEETaxValue")
-                            Dim wEEETaxValue As Price = itemAttributes.WEEETaxValue
-                            If wEEETaxValue.IsSetAmount() Then
+                            Dim weeeTaxValue As Price = itemAttributes.WEEETaxValue
+                            If weeeTaxValue.IsSetAmount() Then
                                 Console.WriteLine("                            Amount")
-                                Console.WriteLine("                                {0}", wEEETaxValue.Amount)
+                                Console.WriteLine("                                {0}", weeeTaxValue.Amount)
                             End If
-                            If wEEETaxValue.IsSetCurrencyCode() Then
+                            If weeeTaxValue.IsSetCurrencyCode() Then
                                 Console.WriteLine("                            CurrencyCode")
-                                Console.WriteLine("                                {0}", wEEETaxValue.CurrencyCode)
+                                Console.WriteLine("                                {0}", weeeTaxValue.CurrencyCode)
                             End If
-                            If wEEETaxValue.IsSetFormattedPrice() Then
+                            If weeeTaxValue.IsSetFormattedPrice() Then
                                 Console.WriteLine("                            FormattedPrice")
-                                Console.WriteLine("                                {0}", wEEETaxValue.FormattedPrice)
+                                Console.WriteLine("                                {0}", weeeTaxValue.FormattedPrice)
                             End If
                         End If
                         If itemAttributes.IsSetWirelessMicrophoneFrequency() Then
@@ -1624,9 +1624,9 @@ Partial Public Class SimilarityLookupSample
                             Console.WriteLine("                            {0}", itemAttributes.WirelessMicrophoneFrequency)
                         End If
                     End If
-                    If item1.IsSetMerchantItemAttributes() Then
+                    If item.IsSetMerchantItemAttributes() Then
                         Console.WriteLine("                    MerchantItemAttributes")
-                        Dim merchantItemAttributes As MerchantItemAttributes = item1.MerchantItemAttributes
+                        Dim merchantItemAttributes As MerchantItemAttributes = item.MerchantItemAttributes
                         Dim actor As List(Of String) = merchantItemAttributes.Actor
                         For Each arg As String In actor
                             Console.WriteLine("                        Actor")
@@ -1834,16 +1834,16 @@ Partial Public Class SimilarityLookupSample
                         End If
                         If merchantItemAttributes.IsSetCPUSpeed() Then
                             Console.WriteLine("                        CPUSpeed")
-                            Dim cPUSpeed As DecimalWithUnits = merchantItemAttributes.CPUSpeed
+                            Dim cpuSpeed As DecimalWithUnits = merchantItemAttributes.CPUSpeed
                         End If
                         If merchantItemAttributes.IsSetCPUType() Then
                             Console.WriteLine("                        CPUType")
                             Console.WriteLine("                            {0}", merchantItemAttributes.CPUType)
                         End If
-                        Dim creator As List(Of Creator) = merchantItemAttributes.Creator
-                        For Each creator1 As Creator In creator
+                        Dim creatorList As List(Of Creator) = merchantItemAttributes.Creator
+                        For Each creator As Creator In creatorList
                             Console.WriteLine("                        Creator")
-                        Next creator1
+                        Next creator
                         If merchantItemAttributes.IsSetCuisine() Then
                             Console.WriteLine("                        Cuisine")
                             Console.WriteLine("                            {0}", merchantItemAttributes.Cuisine)
@@ -2093,7 +2093,7 @@ Partial Public Class SimilarityLookupSample
                         End If
                         If merchantItemAttributes.IsSetISOEquivalent() Then
                             Console.WriteLine("                        ISOEquivalent")
-                            Dim iSOEquivalent As NonNegativeIntegerWithUnits = merchantItemAttributes.ISOEquivalent
+                            Dim isoEquivalent As NonNegativeIntegerWithUnits = merchantItemAttributes.ISOEquivalent
                         End If
                         If merchantItemAttributes.IsSetIssuesPerYear() Then
                             Console.WriteLine("                        IssuesPerYear")
@@ -2130,22 +2130,22 @@ Partial Public Class SimilarityLookupSample
                         If merchantItemAttributes.IsSetLanguages() Then
                             Console.WriteLine("                        Languages")
                             Dim languages As Languages = merchantItemAttributes.Languages
-                            Dim language As List(Of Language) = languages.Language
-                            For Each language1 As Language In language
+                            Dim languageList As List(Of Language) = languages.Language
+                            For Each language As Language In languageList
                                 Console.WriteLine("                            Language")
-                                If language1.IsSetName() Then
+                                If language.IsSetName() Then
                                     Console.WriteLine("                                Name")
-                                    Console.WriteLine("                                    {0}", language1.Name)
+                                    Console.WriteLine("                                    {0}", language.Name)
                                 End If
-                                If language1.IsSetType() Then
+                                If language.IsSetType() Then
                                     Console.WriteLine("                                Type")
-                                    Console.WriteLine("                                    {0}", language1.Type)
+                                    Console.WriteLine("                                    {0}", language.Type)
                                 End If
-                                If language1.IsSetAudioFormat() Then
+                                If language.IsSetAudioFormat() Then
                                     Console.WriteLine("                                AudioFormat")
-                                    Console.WriteLine("                                    {0}", language1.AudioFormat)
+                                    Console.WriteLine("                                    {0}", language.AudioFormat)
                                 End If
-                            Next language1
+                            Next language
                         End If
                         If merchantItemAttributes.IsSetLegalDisclaimer() Then
                             Console.WriteLine("                        LegalDisclaimer")
@@ -2739,15 +2739,15 @@ Partial Public Class SimilarityLookupSample
                             Console.WriteLine("                            {0}", merchantItemAttributes.WirelessMicrophoneFrequency)
                         End If
                     End If
-                    If item1.IsSetCollections() Then
+                    If item.IsSetCollections() Then
                         Console.WriteLine("                    Collections")
-                        Dim collections As Collections = item1.Collections
-                        Dim collection As List(Of CollectionsCollection) = collections.Collection
-                        For Each collection1 As CollectionsCollection In collection
+                        Dim collections As Collections = item.Collections
+                        Dim collectionList As List(Of CollectionsCollection) = collections.Collection
+                        For Each collection As CollectionsCollection In collectionList
                             Console.WriteLine("                        Collection")
-                            If collection1.IsSetCollectionSummary() Then
+                            If collection.IsSetCollectionSummary() Then
                                 Console.WriteLine("                            CollectionSummary")
-                                Dim collectionSummary As CollectionSummary = collection1.CollectionSummary
+                                Dim collectionSummary As CollectionSummary = collection.CollectionSummary
                                 If collectionSummary.IsSetLowestListPrice() Then
                                     Console.WriteLine("                                LowestListPrice")
                                     Dim lowestListPrice As Price = collectionSummary.LowestListPrice
@@ -2813,9 +2813,9 @@ Partial Public Class SimilarityLookupSample
                                     End If
                                 End If
                             End If
-                            If collection1.IsSetCollectionParent() Then
+                            If collection.IsSetCollectionParent() Then
                                 Console.WriteLine("                            CollectionParent")
-                                Dim collectionParent As CollectionParent = collection1.CollectionParent
+                                Dim collectionParent As CollectionParent = collection.CollectionParent
                                 If collectionParent.IsSetASIN() Then
                                     Console.WriteLine("                                ASIN")
                                     Console.WriteLine("                                    {0}", collectionParent.ASIN)
@@ -2825,32 +2825,32 @@ Partial Public Class SimilarityLookupSample
                                     Console.WriteLine("                                    {0}", collectionParent.Title)
                                 End If
                             End If
-                            Dim collectionItem As List(Of CollectionItem) = collection1.CollectionItem
-                            For Each collectionItem1 As CollectionItem In collectionItem
+                            Dim collectionItemList As List(Of CollectionItem) = collection.CollectionItem
+                            For Each collectionItem As CollectionItem In collectionItemList
                                 Console.WriteLine("                            CollectionItem")
-                                If collectionItem1.IsSetASIN() Then
+                                If collectionItem.IsSetASIN() Then
                                     Console.WriteLine("                                ASIN")
-                                    Console.WriteLine("                                    {0}", collectionItem1.ASIN)
+                                    Console.WriteLine("                                    {0}", collectionItem.ASIN)
                                 End If
-                                If collectionItem1.IsSetTitle() Then
+                                If collectionItem.IsSetTitle() Then
                                     Console.WriteLine("                                Title")
-                                    Console.WriteLine("                                    {0}", collectionItem1.Title)
+                                    Console.WriteLine("                                    {0}", collectionItem.Title)
                                 End If
-                            Next collectionItem1
-                        Next collection1
+                            Next collectionItem
+                        Next collection
                     End If
-                    If item1.IsSetSubjects() Then
+                    If item.IsSetSubjects() Then
                         Console.WriteLine("                    Subjects")
-                        Dim subjects As Subjects = item1.Subjects
+                        Dim subjects As Subjects = item.Subjects
                         Dim subject As List(Of String) = subjects.Subject
                         For Each arg As String In subject
                             Console.WriteLine("                        Subject")
                             Console.WriteLine("                            {0}", arg)
                         Next arg
                     End If
-                    If item1.IsSetOfferSummary() Then
+                    If item.IsSetOfferSummary() Then
                         Console.WriteLine("                    OfferSummary")
-                        Dim offerSummary As OfferSummary = item1.OfferSummary
+                        Dim offerSummary As OfferSummary = item.OfferSummary
                         If offerSummary.IsSetLowestNewPrice() Then
                             Console.WriteLine("                        LowestNewPrice")
                             Dim lowestNewPrice As Price = offerSummary.LowestNewPrice
@@ -2932,9 +2932,9 @@ Partial Public Class SimilarityLookupSample
                             Console.WriteLine("                            {0}", offerSummary.TotalRefurbished)
                         End If
                     End If
-                    If item1.IsSetOffers() Then
+                    If item.IsSetOffers() Then
                         Console.WriteLine("                    Offers")
-                        Dim offers As Offers = item1.Offers
+                        Dim offers As Offers = item.Offers
                         If offers.IsSetTotalOffers() Then
                             Console.WriteLine("                        TotalOffers")
                             Console.WriteLine("                            {0}", offers.TotalOffers)
@@ -2943,12 +2943,12 @@ Partial Public Class SimilarityLookupSample
                             Console.WriteLine("                        TotalOfferPages")
                             Console.WriteLine("                            {0}", offers.TotalOfferPages)
                         End If
-                        Dim offer As List(Of Offer) = offers.Offer
-                        For Each offer1 As Offer In offer
+                        Dim offerList As List(Of Offer) = offers.Offer
+                        For Each offer As Offer In offerList
                             Console.WriteLine("                        Offer")
-                            If offer1.IsSetMerchant() Then
+                            If offer.IsSetMerchant() Then
                                 Console.WriteLine("                            Merchant")
-                                Dim merchant As Merchant = offer1.Merchant
+                                Dim merchant As Merchant = offer.Merchant
                                 If merchant.IsSetMerchantId() Then
                                     Console.WriteLine("                                MerchantId")
                                     Console.WriteLine("                                    {0}", merchant.MerchantId)
@@ -2974,9 +2974,9 @@ Partial Public Class SimilarityLookupSample
                                     Console.WriteLine("                                    {0}", merchant.TotalFeedbackPages)
                                 End If
                             End If
-                            If offer1.IsSetSeller() Then
+                            If offer.IsSetSeller() Then
                                 Console.WriteLine("                            Seller")
-                                Dim seller As Seller = offer1.Seller
+                                Dim seller As Seller = offer.Seller
                                 If seller.IsSetSellerId() Then
                                     Console.WriteLine("                                SellerId")
                                     Console.WriteLine("                                    {0}", seller.SellerId)
@@ -3040,51 +3040,51 @@ Partial Public Class SimilarityLookupSample
                                 If seller.IsSetSellerFeedbackSummary() Then
                                     Console.WriteLine("                                SellerFeedbackSummary")
                                     Dim sellerFeedbackSummary As SellerFeedbackSummary = seller.SellerFeedbackSummary
-                                    Dim feedbackDateRange As List(Of FeedbackDateRange) = sellerFeedbackSummary.FeedbackDateRange
-                                    For Each feedbackDateRange1 As FeedbackDateRange In feedbackDateRange
+                                    Dim feedbackDateRangeList As List(Of FeedbackDateRange) = sellerFeedbackSummary.FeedbackDateRange
+                                    For Each feedbackDateRange As FeedbackDateRange In feedbackDateRangeList
                                         Console.WriteLine("                                    FeedbackDateRange")
-                                        Dim sellerFeedbackRating As List(Of SellerFeedbackRating) = feedbackDateRange1.SellerFeedbackRating
-                                        For Each sellerFeedbackRating1 As SellerFeedbackRating In sellerFeedbackRating
+                                        Dim sellerFeedbackRatingList As List(Of SellerFeedbackRating) = feedbackDateRange.SellerFeedbackRating
+                                        For Each sellerFeedbackRating As SellerFeedbackRating In sellerFeedbackRatingList
                                             Console.WriteLine("                                        SellerFeedbackRating")
-                                            If sellerFeedbackRating1.IsSetCount() Then
+                                            If sellerFeedbackRating.IsSetCount() Then
                                                 Console.WriteLine("                                            Count")
-                                                Console.WriteLine("                                                {0}", sellerFeedbackRating1.Count)
+                                                Console.WriteLine("                                                {0}", sellerFeedbackRating.Count)
                                             End If
-                                            If sellerFeedbackRating1.IsSetPercentage() Then
+                                            If sellerFeedbackRating.IsSetPercentage() Then
                                                 Console.WriteLine("                                            Percentage")
-                                                Console.WriteLine("                                                {0}", sellerFeedbackRating1.Percentage)
+                                                Console.WriteLine("                                                {0}", sellerFeedbackRating.Percentage)
                                             End If
-                                        Next sellerFeedbackRating1
-                                    Next feedbackDateRange1
+                                        Next sellerFeedbackRating
+                                    Next feedbackDateRange
                                 End If
                                 If seller.IsSetSellerFeedback() Then
                                     Console.WriteLine("                                SellerFeedback")
                                     Dim sellerFeedback As SellerFeedback = seller.SellerFeedback
-                                    Dim feedback As List(Of Feedback) = sellerFeedback.Feedback
-                                    For Each feedback1 As Feedback In feedback
+                                    Dim feedbackList As List(Of Feedback) = sellerFeedback.Feedback
+                                    For Each feedback As Feedback In feedbackList
                                         Console.WriteLine("                                    Feedback")
-                                        If feedback1.IsSetRating() Then
+                                        If feedback.IsSetRating() Then
                                             Console.WriteLine("                                        Rating")
-                                            Console.WriteLine("                                            {0}", feedback1.Rating)
+                                            Console.WriteLine("                                            {0}", feedback.Rating)
                                         End If
-                                        If feedback1.IsSetComment() Then
+                                        If feedback.IsSetComment() Then
                                             Console.WriteLine("                                        Comment")
-                                            Console.WriteLine("                                            {0}", feedback1.Comment)
+                                            Console.WriteLine("                                            {0}", feedback.Comment)
                                         End If
-                                        If feedback1.IsSetDate() Then
+                                        If feedback.IsSetDate() Then
                                             Console.WriteLine("                                        Date")
-                                            Console.WriteLine("                                            {0}", feedback1.Date)
+                                            Console.WriteLine("                                            {0}", feedback.Date)
                                         End If
-                                        If feedback1.IsSetRatedBy() Then
+                                        If feedback.IsSetRatedBy() Then
                                             Console.WriteLine("                                        RatedBy")
-                                            Console.WriteLine("                                            {0}", feedback1.RatedBy)
+                                            Console.WriteLine("                                            {0}", feedback.RatedBy)
                                         End If
-                                    Next feedback1
+                                    Next feedback
                                 End If
                             End If
-                            If offer1.IsSetOfferAttributes() Then
+                            If offer.IsSetOfferAttributes() Then
                                 Console.WriteLine("                            OfferAttributes")
-                                Dim offerAttributes As OfferAttributes = offer1.OfferAttributes
+                                Dim offerAttributes As OfferAttributes = offer.OfferAttributes
                                 If offerAttributes.IsSetCondition() Then
                                     Console.WriteLine("                                Condition")
                                     Console.WriteLine("                                    {0}", offerAttributes.Condition)
@@ -3106,20 +3106,20 @@ Partial Public Class SimilarityLookupSample
                                     Console.WriteLine("                                    {0}", offerAttributes.WillShipInternational)
                                 End If
                             End If
-                            Dim offerListing As List(Of OfferListing) = offer1.OfferListing
-                            For Each offerListing1 As OfferListing In offerListing
+                            Dim offerListingList As List(Of OfferListing) = offer.OfferListing
+                            For Each offerListing As OfferListing In offerListingList
                                 Console.WriteLine("                            OfferListing")
-                                If offerListing1.IsSetOfferListingId() Then
+                                If offerListing.IsSetOfferListingId() Then
                                     Console.WriteLine("                                OfferListingId")
-                                    Console.WriteLine("                                    {0}", offerListing1.OfferListingId)
+                                    Console.WriteLine("                                    {0}", offerListing.OfferListingId)
                                 End If
-                                If offerListing1.IsSetExchangeId() Then
+                                If offerListing.IsSetExchangeId() Then
                                     Console.WriteLine("                                ExchangeId")
-                                    Console.WriteLine("                                    {0}", offerListing1.ExchangeId)
+                                    Console.WriteLine("                                    {0}", offerListing.ExchangeId)
                                 End If
-                                If offerListing1.IsSetPrice() Then
+                                If offerListing.IsSetPrice() Then
                                     Console.WriteLine("                                Price")
-                                    Dim price As Price = offerListing1.Price
+                                    Dim price As Price = offerListing.Price
                                     If price.IsSetAmount() Then
                                         Console.WriteLine("                                    Amount")
                                         Console.WriteLine("                                        {0}", price.Amount)
@@ -3133,9 +3133,9 @@ Partial Public Class SimilarityLookupSample
                                         Console.WriteLine("                                        {0}", price.FormattedPrice)
                                     End If
                                 End If
-                                If offerListing1.IsSetSalePrice() Then
+                                If offerListing.IsSetSalePrice() Then
                                     Console.WriteLine("                                SalePrice")
-                                    Dim salePrice As Price = offerListing1.SalePrice
+                                    Dim salePrice As Price = offerListing.SalePrice
                                     If salePrice.IsSetAmount() Then
                                         Console.WriteLine("                                    Amount")
                                         Console.WriteLine("                                        {0}", salePrice.Amount)
@@ -3149,9 +3149,9 @@ Partial Public Class SimilarityLookupSample
                                         Console.WriteLine("                                        {0}", salePrice.FormattedPrice)
                                     End If
                                 End If
-                                If offerListing1.IsSetAmountSaved() Then
+                                If offerListing.IsSetAmountSaved() Then
                                     Console.WriteLine("                                AmountSaved")
-                                    Dim amountSaved As Price = offerListing1.AmountSaved
+                                    Dim amountSaved As Price = offerListing.AmountSaved
                                     If amountSaved.IsSetAmount() Then
                                         Console.WriteLine("                                    Amount")
                                         Console.WriteLine("                                        {0}", amountSaved.Amount)
@@ -3165,17 +3165,17 @@ Partial Public Class SimilarityLookupSample
                                         Console.WriteLine("                                        {0}", amountSaved.FormattedPrice)
                                     End If
                                 End If
-                                If offerListing1.IsSetPercentageSaved() Then
+                                If offerListing.IsSetPercentageSaved() Then
                                     Console.WriteLine("                                PercentageSaved")
-                                    Console.WriteLine("                                    {0}", offerListing1.PercentageSaved)
+                                    Console.WriteLine("                                    {0}", offerListing.PercentageSaved)
                                 End If
-                                If offerListing1.IsSetAvailability() Then
+                                If offerListing.IsSetAvailability() Then
                                     Console.WriteLine("                                Availability")
-                                    Console.WriteLine("                                    {0}", offerListing1.Availability)
+                                    Console.WriteLine("                                    {0}", offerListing.Availability)
                                 End If
-                                If offerListing1.IsSetAvailabilityAttributes() Then
+                                If offerListing.IsSetAvailabilityAttributes() Then
                                     Console.WriteLine("                                AvailabilityAttributes")
-                                    Dim availabilityAttributes As AvailabilityAttributes = offerListing1.AvailabilityAttributes
+                                    Dim availabilityAttributes As AvailabilityAttributes = offerListing.AvailabilityAttributes
                                     If availabilityAttributes.IsSetAvailabilityType() Then
                                         Console.WriteLine("                                    AvailabilityType")
                                         Console.WriteLine("                                        {0}", availabilityAttributes.AvailabilityType)
@@ -3193,68 +3193,68 @@ Partial Public Class SimilarityLookupSample
                                         Console.WriteLine("                                        {0}", availabilityAttributes.MaximumHours)
                                     End If
                                 End If
-                                If offerListing1.IsSetQuantity() Then
+                                If offerListing.IsSetQuantity() Then
                                     Console.WriteLine("                                Quantity")
-                                    Console.WriteLine("                                    {0}", offerListing1.Quantity)
+                                    Console.WriteLine("                                    {0}", offerListing.Quantity)
                                 End If
-                                If offerListing1.IsSetISPUStoreAddress() Then
+                                If offerListing.IsSetISPUStoreAddress() Then
                                     Console.WriteLine("                                ISPUStoreAddress")
-                                    Dim iSPUStoreAddress As Address = offerListing1.ISPUStoreAddress
-                                    If iSPUStoreAddress.IsSetName() Then
+                                    Dim ispuStoreAddress As Address = offerListing.ISPUStoreAddress
+                                    If ispuStoreAddress.IsSetName() Then
                                         Console.WriteLine("                                    Name")
-                                        Console.WriteLine("                                        {0}", iSPUStoreAddress.Name)
+                                        Console.WriteLine("                                        {0}", ispuStoreAddress.Name)
                                     End If
-                                    If iSPUStoreAddress.IsSetAddress1() Then
+                                    If ispuStoreAddress.IsSetAddress1() Then
                                         Console.WriteLine("                                    Address1")
-                                        Console.WriteLine("                                        {0}", iSPUStoreAddress.Address1)
+                                        Console.WriteLine("                                        {0}", ispuStoreAddress.Address1)
                                     End If
-                                    If iSPUStoreAddress.IsSetAddress2() Then
+                                    If ispuStoreAddress.IsSetAddress2() Then
                                         Console.WriteLine("                                    Address2")
-                                        Console.WriteLine("                                        {0}", iSPUStoreAddress.Address2)
+                                        Console.WriteLine("                                        {0}", ispuStoreAddress.Address2)
                                     End If
-                                    If iSPUStoreAddress.IsSetAddress3() Then
+                                    If ispuStoreAddress.IsSetAddress3() Then
                                         Console.WriteLine("                                    Address3")
-                                        Console.WriteLine("                                        {0}", iSPUStoreAddress.Address3)
+                                        Console.WriteLine("                                        {0}", ispuStoreAddress.Address3)
                                     End If
-                                    If iSPUStoreAddress.IsSetCity() Then
+                                    If ispuStoreAddress.IsSetCity() Then
                                         Console.WriteLine("                                    City")
-                                        Console.WriteLine("                                        {0}", iSPUStoreAddress.City)
+                                        Console.WriteLine("                                        {0}", ispuStoreAddress.City)
                                     End If
-                                    If iSPUStoreAddress.IsSetState() Then
+                                    If ispuStoreAddress.IsSetState() Then
                                         Console.WriteLine("                                    State")
-                                        Console.WriteLine("                                        {0}", iSPUStoreAddress.State)
+                                        Console.WriteLine("                                        {0}", ispuStoreAddress.State)
                                     End If
-                                    If iSPUStoreAddress.IsSetPostalCode() Then
+                                    If ispuStoreAddress.IsSetPostalCode() Then
                                         Console.WriteLine("                                    PostalCode")
-                                        Console.WriteLine("                                        {0}", iSPUStoreAddress.PostalCode)
+                                        Console.WriteLine("                                        {0}", ispuStoreAddress.PostalCode)
                                     End If
-                                    If iSPUStoreAddress.IsSetCountry() Then
+                                    If ispuStoreAddress.IsSetCountry() Then
                                         Console.WriteLine("                                    Country")
-                                        Console.WriteLine("                                        {0}", iSPUStoreAddress.Country)
+                                        Console.WriteLine("                                        {0}", ispuStoreAddress.Country)
                                     End If
                                 End If
-                                If offerListing1.IsSetISPUStoreHours() Then
+                                If offerListing.IsSetISPUStoreHours() Then
                                     Console.WriteLine("                                ISPUStoreHours")
-                                    Console.WriteLine("                                    {0}", offerListing1.ISPUStoreHours)
+                                    Console.WriteLine("                                    {0}", offerListing.ISPUStoreHours)
                                 End If
-                                If offerListing1.IsSetIsEligibleForSuperSaverShipping() Then
+                                If offerListing.IsSetIsEligibleForSuperSaverShipping() Then
                                     Console.WriteLine("                                IsEligibleForSuperSaverShipping")
-                                    Console.WriteLine("                                    {0}", offerListing1.IsEligibleForSuperSaverShipping)
+                                    Console.WriteLine("                                    {0}", offerListing.IsEligibleForSuperSaverShipping)
                                 End If
-                                If offerListing1.IsSetSalesRestriction() Then
+                                If offerListing.IsSetSalesRestriction() Then
                                     Console.WriteLine("                                SalesRestriction")
-                                    Console.WriteLine("                                    {0}", offerListing1.SalesRestriction)
+                                    Console.WriteLine("                                    {0}", offerListing.SalesRestriction)
                                 End If
-                                Dim shippingCharge As List(Of ShippingCharge) = offerListing1.ShippingCharge
-                                For Each shippingCharge1 As ShippingCharge In shippingCharge
+                                Dim shippingChargeList As List(Of ShippingCharge) = offerListing.ShippingCharge
+                                For Each shippingCharge As ShippingCharge In shippingChargeList
                                     Console.WriteLine("                                ShippingCharge")
-                                    If shippingCharge1.IsSetShippingType() Then
+                                    If shippingCharge.IsSetShippingType() Then
                                         Console.WriteLine("                                    ShippingType")
-                                        Console.WriteLine("                                        {0}", shippingCharge1.ShippingType)
+                                        Console.WriteLine("                                        {0}", shippingCharge.ShippingType)
                                     End If
-                                    If shippingCharge1.IsSetShippingPrice() Then
+                                    If shippingCharge.IsSetShippingPrice() Then
                                         Console.WriteLine("                                    ShippingPrice")
-                                        Dim shippingPrice As Price = shippingCharge1.ShippingPrice
+                                        Dim shippingPrice As Price = shippingCharge.ShippingPrice
                                         If shippingPrice.IsSetAmount() Then
                                             Console.WriteLine("                                        Amount")
                                             Console.WriteLine("                                            {0}", shippingPrice.Amount)
@@ -3268,11 +3268,11 @@ Partial Public Class SimilarityLookupSample
                                             Console.WriteLine("                                            {0}", shippingPrice.FormattedPrice)
                                         End If
                                     End If
-                                Next shippingCharge1
-                            Next offerListing1
-                            If offer1.IsSetLoyaltyPoints() Then
+                                Next shippingCharge
+                            Next offerListing
+                            If offer.IsSetLoyaltyPoints() Then
                                 Console.WriteLine("                            LoyaltyPoints")
-                                Dim loyaltyPoints As LoyaltyPoints = offer1.LoyaltyPoints
+                                Dim loyaltyPoints As LoyaltyPoints = offer.LoyaltyPoints
                                 If loyaltyPoints.IsSetPoints() Then
                                     Console.WriteLine("                                Points")
                                     Console.WriteLine("                                    {0}", loyaltyPoints.Points)
@@ -3294,15 +3294,15 @@ Partial Public Class SimilarityLookupSample
                                     End If
                                 End If
                             End If
-                            If offer1.IsSetPromotions() Then
+                            If offer.IsSetPromotions() Then
                                 Console.WriteLine("                            Promotions")
-                                Dim promotions As Promotions = offer1.Promotions
-                                Dim promotion As List(Of Promotion) = promotions.Promotion
-                                For Each promotion1 As Promotion In promotion
+                                Dim promotions As Promotions = offer.Promotions
+                                Dim promotionList As List(Of Promotion) = promotions.Promotion
+                                For Each promotion As Promotion In promotionList
                                     Console.WriteLine("                                Promotion")
-                                    If promotion1.IsSetSummary() Then
+                                    If promotion.IsSetSummary() Then
                                         Console.WriteLine("                                    Summary")
-                                        Dim summary As PromotionSummary = promotion1.Summary
+                                        Dim summary As PromotionSummary = promotion.Summary
                                         If summary.IsSetPromotionId() Then
                                             Console.WriteLine("                                        PromotionId")
                                             Console.WriteLine("                                            {0}", summary.PromotionId)
@@ -3332,9 +3332,9 @@ Partial Public Class SimilarityLookupSample
                                             Console.WriteLine("                                            {0}", summary.TermsAndConditions)
                                         End If
                                     End If
-                                    If promotion1.IsSetDetails() Then
+                                    If promotion.IsSetDetails() Then
                                         Console.WriteLine("                                    Details")
-                                        Dim details As PromotionDetails = promotion1.Details
+                                        Dim details As PromotionDetails = promotion.Details
                                         If details.IsSetMerchantId() Then
                                             Console.WriteLine("                                        MerchantId")
                                             Console.WriteLine("                                            {0}", details.MerchantId)
@@ -3378,20 +3378,20 @@ Partial Public Class SimilarityLookupSample
                                         If details.IsSetEligibilityRequirements() Then
                                             Console.WriteLine("                                        EligibilityRequirements")
                                             Dim eligibilityRequirements As PromotionEligibilityRequirements = details.EligibilityRequirements
-                                            Dim eligibilityRequirement As List(Of PromotionEligibilityRequirement) = eligibilityRequirements.EligibilityRequirement
-                                            For Each eligibilityRequirement1 As PromotionEligibilityRequirement In eligibilityRequirement
+                                            Dim eligibilityRequirementList As List(Of PromotionEligibilityRequirement) = eligibilityRequirements.EligibilityRequirement
+                                            For Each eligibilityRequirement As PromotionEligibilityRequirement In eligibilityRequirementList
                                                 Console.WriteLine("                                            EligibilityRequirement")
-                                                If eligibilityRequirement1.IsSetEligibilityRequirementType() Then
+                                                If eligibilityRequirement.IsSetEligibilityRequirementType() Then
                                                     Console.WriteLine("                                                EligibilityRequirementType")
-                                                    Console.WriteLine("                                                    {0}", eligibilityRequirement1.EligibilityRequirementType)
+                                                    Console.WriteLine("                                                    {0}", eligibilityRequirement.EligibilityRequirementType)
                                                 End If
-                                                If eligibilityRequirement1.IsSetQuantity() Then
+                                                If eligibilityRequirement.IsSetQuantity() Then
                                                     Console.WriteLine("                                                Quantity")
-                                                    Console.WriteLine("                                                    {0}", eligibilityRequirement1.Quantity)
+                                                    Console.WriteLine("                                                    {0}", eligibilityRequirement.Quantity)
                                                 End If
-                                                If eligibilityRequirement1.IsSetCurrencyAmount() Then
+                                                If eligibilityRequirement.IsSetCurrencyAmount() Then
                                                     Console.WriteLine("                                                CurrencyAmount")
-                                                    Dim currencyAmount As Price = eligibilityRequirement1.CurrencyAmount
+                                                    Dim currencyAmount As Price = eligibilityRequirement.CurrencyAmount
                                                     If currencyAmount.IsSetAmount() Then
                                                         Console.WriteLine("                                                    Amount")
                                                         Console.WriteLine("                                                        {0}", currencyAmount.Amount)
@@ -3405,33 +3405,33 @@ Partial Public Class SimilarityLookupSample
                                                         Console.WriteLine("                                                        {0}", currencyAmount.FormattedPrice)
                                                     End If
                                                 End If
-                                            Next eligibilityRequirement1
+                                            Next eligibilityRequirement
                                         End If
                                         If details.IsSetBenefits() Then
                                             Console.WriteLine("                                        Benefits")
                                             Dim benefits As PromotionBenefits = details.Benefits
-                                            Dim benefit As List(Of PromotionBenefit) = benefits.Benefit
-                                            For Each benefit1 As PromotionBenefit In benefit
+                                            Dim benefitList As List(Of PromotionBenefit) = benefits.Benefit
+                                            For Each benefit As PromotionBenefit In benefitList
                                                 Console.WriteLine("                                            Benefit")
-                                                If benefit1.IsSetBenefitType() Then
+                                                If benefit.IsSetBenefitType() Then
                                                     Console.WriteLine("                                                BenefitType")
-                                                    Console.WriteLine("                                                    {0}", benefit1.BenefitType)
+                                                    Console.WriteLine("                                                    {0}", benefit.BenefitType)
                                                 End If
-                                                If benefit1.IsSetComponentType() Then
+                                                If benefit.IsSetComponentType() Then
                                                     Console.WriteLine("                                                ComponentType")
-                                                    Console.WriteLine("                                                    {0}", benefit1.ComponentType)
+                                                    Console.WriteLine("                                                    {0}", benefit.ComponentType)
                                                 End If
-                                                If benefit1.IsSetQuantity() Then
+                                                If benefit.IsSetQuantity() Then
                                                     Console.WriteLine("                                                Quantity")
-                                                    Console.WriteLine("                                                    {0}", benefit1.Quantity)
+                                                    Console.WriteLine("                                                    {0}", benefit.Quantity)
                                                 End If
-                                                If benefit1.IsSetPercentOff() Then
+                                                If benefit.IsSetPercentOff() Then
                                                     Console.WriteLine("                                                PercentOff")
-                                                    Console.WriteLine("                                                    {0}", benefit1.PercentOff)
+                                                    Console.WriteLine("                                                    {0}", benefit.PercentOff)
                                                 End If
-                                                If benefit1.IsSetFixedAmount() Then
+                                                If benefit.IsSetFixedAmount() Then
                                                     Console.WriteLine("                                                FixedAmount")
-                                                    Dim fixedAmount As Price = benefit1.FixedAmount
+                                                    Dim fixedAmount As Price = benefit.FixedAmount
                                                     If fixedAmount.IsSetAmount() Then
                                                         Console.WriteLine("                                                    Amount")
                                                         Console.WriteLine("                                                        {0}", fixedAmount.Amount)
@@ -3445,9 +3445,9 @@ Partial Public Class SimilarityLookupSample
                                                         Console.WriteLine("                                                        {0}", fixedAmount.FormattedPrice)
                                                     End If
                                                 End If
-                                                If benefit1.IsSetCeiling() Then
+                                                If benefit.IsSetCeiling() Then
                                                     Console.WriteLine("                                                Ceiling")
-                                                    Dim ceiling As Price = benefit1.Ceiling
+                                                    Dim ceiling As Price = benefit.Ceiling
                                                     If ceiling.IsSetAmount() Then
                                                         Console.WriteLine("                                                    Amount")
                                                         Console.WriteLine("                                                        {0}", ceiling.Amount)
@@ -3461,7 +3461,7 @@ Partial Public Class SimilarityLookupSample
                                                         Console.WriteLine("                                                        {0}", ceiling.FormattedPrice)
                                                     End If
                                                 End If
-                                            Next benefit1
+                                            Next benefit
                                         End If
                                         If details.IsSetItemApplicability() Then
                                             Console.WriteLine("                                        ItemApplicability")
@@ -3484,13 +3484,13 @@ Partial Public Class SimilarityLookupSample
                                             Console.WriteLine("                                            {0}", details.MerchandisingMessage)
                                         End If
                                     End If
-                                Next promotion1
+                                Next promotion
                             End If
-                        Next offer1
+                        Next offer
                     End If
-                    If item1.IsSetVariationSummary() Then
+                    If item.IsSetVariationSummary() Then
                         Console.WriteLine("                    VariationSummary")
-                        Dim variationSummary As VariationSummary = item1.VariationSummary
+                        Dim variationSummary As VariationSummary = item.VariationSummary
                         If variationSummary.IsSetLowestPrice() Then
                             Console.WriteLine("                        LowestPrice")
                             Dim lowestPrice As Price = variationSummary.LowestPrice
@@ -3560,9 +3560,9 @@ Partial Public Class SimilarityLookupSample
                             Console.WriteLine("                            {0}", variationSummary.SingleMerchantId)
                         End If
                     End If
-                    If item1.IsSetVariations() Then
+                    If item.IsSetVariations() Then
                         Console.WriteLine("                    Variations")
-                        Dim variations As Variations = item1.Variations
+                        Dim variations As Variations = item.Variations
                         If variations.IsSetTotalVariations() Then
                             Console.WriteLine("                        TotalVariations")
                             Console.WriteLine("                            {0}", variations.TotalVariations)
@@ -3581,9 +3581,9 @@ Partial Public Class SimilarityLookupSample
                             Next arg
                         End If
                     End If
-                    If item1.IsSetCustomerReviews() Then
+                    If item.IsSetCustomerReviews() Then
                         Console.WriteLine("                    CustomerReviews")
-                        Dim customerReviews As CustomerReviews = item1.CustomerReviews
+                        Dim customerReviews As CustomerReviews = item.CustomerReviews
                         If customerReviews.IsSetAverageRating() Then
                             Console.WriteLine("                        AverageRating")
                             Console.WriteLine("                            {0}", customerReviews.AverageRating)
@@ -3596,28 +3596,28 @@ Partial Public Class SimilarityLookupSample
                             Console.WriteLine("                        TotalReviewPages")
                             Console.WriteLine("                            {0}", customerReviews.TotalReviewPages)
                         End If
-                        Dim review As List(Of Review) = customerReviews.Review
-                        For Each review1 As Review In review
+                        Dim reviewList As List(Of Review) = customerReviews.Review
+                        For Each review As Review In reviewList
                             Console.WriteLine("                        Review")
-                            If review1.IsSetASIN() Then
+                            If review.IsSetASIN() Then
                                 Console.WriteLine("                            ASIN")
-                                Console.WriteLine("                                {0}", review1.ASIN)
+                                Console.WriteLine("                                {0}", review.ASIN)
                             End If
-                            If review1.IsSetRating() Then
+                            If review.IsSetRating() Then
                                 Console.WriteLine("                            Rating")
-                                Console.WriteLine("                                {0}", review1.Rating)
+                                Console.WriteLine("                                {0}", review.Rating)
                             End If
-                            If review1.IsSetHelpfulVotes() Then
+                            If review.IsSetHelpfulVotes() Then
                                 Console.WriteLine("                            HelpfulVotes")
-                                Console.WriteLine("                                {0}", review1.HelpfulVotes)
+                                Console.WriteLine("                                {0}", review.HelpfulVotes)
                             End If
-                            If review1.IsSetCustomerId() Then
+                            If review.IsSetCustomerId() Then
                                 Console.WriteLine("                            CustomerId")
-                                Console.WriteLine("                                {0}", review1.CustomerId)
+                                Console.WriteLine("                                {0}", review.CustomerId)
                             End If
-                            If review1.IsSetReviewer() Then
+                            If review.IsSetReviewer() Then
                                 Console.WriteLine("                            Reviewer")
-                                Dim reviewer As Reviewer = review1.Reviewer
+                                Dim reviewer As Reviewer = review.Reviewer
                                 If reviewer.IsSetCustomerId() Then
                                     Console.WriteLine("                                CustomerId")
                                     Console.WriteLine("                                    {0}", reviewer.CustomerId)
@@ -3635,167 +3635,167 @@ Partial Public Class SimilarityLookupSample
                                     Console.WriteLine("                                    {0}", reviewer.Location)
                                 End If
                             End If
-                            If review1.IsSetTotalVotes() Then
+                            If review.IsSetTotalVotes() Then
                                 Console.WriteLine("                            TotalVotes")
-                                Console.WriteLine("                                {0}", review1.TotalVotes)
+                                Console.WriteLine("                                {0}", review.TotalVotes)
                             End If
-                            If review1.IsSetDate() Then
+                            If review.IsSetDate() Then
                                 Console.WriteLine("                            Date")
-                                Console.WriteLine("                                {0}", review1.Date)
+                                Console.WriteLine("                                {0}", review.Date)
                             End If
-                            If review1.IsSetSummary() Then
+                            If review.IsSetSummary() Then
                                 Console.WriteLine("                            Summary")
-                                Console.WriteLine("                                {0}", review1.Summary)
+                                Console.WriteLine("                                {0}", review.Summary)
                             End If
-                            If review1.IsSetContent() Then
+                            If review.IsSetContent() Then
                                 Console.WriteLine("                            Content")
-                                Console.WriteLine("                                {0}", review1.Content)
+                                Console.WriteLine("                                {0}", review.Content)
                             End If
-                        Next review1
+                        Next review
                     End If
-                    If item1.IsSetEditorialReviews() Then
+                    If item.IsSetEditorialReviews() Then
                         Console.WriteLine("                    EditorialReviews")
-                        Dim editorialReviews As EditorialReviews = item1.EditorialReviews
-                        Dim editorialReview As List(Of EditorialReview) = editorialReviews.EditorialReview
-                        For Each editorialReview1 As EditorialReview In editorialReview
+                        Dim editorialReviews As EditorialReviews = item.EditorialReviews
+                        Dim editorialReviewList As List(Of EditorialReview) = editorialReviews.EditorialReview
+                        For Each editorialReview As EditorialReview In editorialReviewList
                             Console.WriteLine("                        EditorialReview")
-                            If editorialReview1.IsSetSource() Then
+                            If editorialReview.IsSetSource() Then
                                 Console.WriteLine("                            Source")
-                                Console.WriteLine("                                {0}", editorialReview1.Source)
+                                Console.WriteLine("                                {0}", editorialReview.Source)
                             End If
-                            If editorialReview1.IsSetContent() Then
+                            If editorialReview.IsSetContent() Then
                                 Console.WriteLine("                            Content")
-                                Console.WriteLine("                                {0}", editorialReview1.Content)
+                                Console.WriteLine("                                {0}", editorialReview.Content)
                             End If
-                            If editorialReview1.IsSetIsLinkSuppressed() Then
+                            If editorialReview.IsSetIsLinkSuppressed() Then
                                 Console.WriteLine("                            IsLinkSuppressed")
-                                Console.WriteLine("                                {0}", editorialReview1.IsLinkSuppressed)
+                                Console.WriteLine("                                {0}", editorialReview.IsLinkSuppressed)
                             End If
-                        Next editorialReview1
+                        Next editorialReview
                     End If
-                    If item1.IsSetSimilarProducts() Then
+                    If item.IsSetSimilarProducts() Then
                         Console.WriteLine("                    SimilarProducts")
-                        Dim similarProducts As SimilarProducts = item1.SimilarProducts
-                        Dim similarProduct As List(Of SimilarProduct) = similarProducts.SimilarProduct
-                        For Each similarProduct1 As SimilarProduct In similarProduct
+                        Dim similarProducts As SimilarProducts = item.SimilarProducts
+                        Dim similarProductList As List(Of SimilarProduct) = similarProducts.SimilarProduct
+                        For Each similarProduct As SimilarProduct In similarProductList
                             Console.WriteLine("                        SimilarProduct")
-                            If similarProduct1.IsSetASIN() Then
+                            If similarProduct.IsSetASIN() Then
                                 Console.WriteLine("                            ASIN")
-                                Console.WriteLine("                                {0}", similarProduct1.ASIN)
+                                Console.WriteLine("                                {0}", similarProduct.ASIN)
                             End If
-                            If similarProduct1.IsSetTitle() Then
+                            If similarProduct.IsSetTitle() Then
                                 Console.WriteLine("                            Title")
-                                Console.WriteLine("                                {0}", similarProduct1.Title)
+                                Console.WriteLine("                                {0}", similarProduct.Title)
                             End If
-                        Next similarProduct1
+                        Next similarProduct
                     End If
-                    If item1.IsSetAccessories() Then
+                    If item.IsSetAccessories() Then
                         Console.WriteLine("                    Accessories")
-                        Dim accessories As Accessories = item1.Accessories
-                        Dim accessory As List(Of Accessory) = accessories.Accessory
-                        For Each accessory1 As Accessory In accessory
+                        Dim accessories As Accessories = item.Accessories
+                        Dim accessoryList As List(Of Accessory) = accessories.Accessory
+                        For Each accessory As Accessory In accessoryList
                             Console.WriteLine("                        Accessory")
-                            If accessory1.IsSetASIN() Then
+                            If accessory.IsSetASIN() Then
                                 Console.WriteLine("                            ASIN")
-                                Console.WriteLine("                                {0}", accessory1.ASIN)
+                                Console.WriteLine("                                {0}", accessory.ASIN)
                             End If
-                            If accessory1.IsSetTitle() Then
+                            If accessory.IsSetTitle() Then
                                 Console.WriteLine("                            Title")
-                                Console.WriteLine("                                {0}", accessory1.Title)
+                                Console.WriteLine("                                {0}", accessory.Title)
                             End If
-                        Next accessory1
+                        Next accessory
                     End If
-                    If item1.IsSetTracks() Then
+                    If item.IsSetTracks() Then
                         Console.WriteLine("                    Tracks")
-                        Dim tracks As Tracks = item1.Tracks
-                        Dim disc As List(Of Disc) = tracks.Disc
-                        For Each disc1 As Disc In disc
+                        Dim tracks As Tracks = item.Tracks
+                        Dim discList As List(Of Disc) = tracks.Disc
+                        For Each disc As Disc In discList
                             Console.WriteLine("                        Disc")
-                            Dim track As List(Of Track) = disc1.Track
-                            For Each track1 As Track In track
+                            Dim trackList As List(Of Track) = disc.Track
+                            For Each track As Track In trackList
                                 Console.WriteLine("                            Track")
-                            Next track1
-                        Next disc1
+                            Next track
+                        Next disc
                     End If
-                    If item1.IsSetBrowseNodes() Then
+                    If item.IsSetBrowseNodes() Then
                         Console.WriteLine("                    BrowseNodes")
-                        Dim browseNodes As BrowseNodes = item1.BrowseNodes
-                        Dim browseNode As List(Of BrowseNode) = browseNodes.BrowseNode
-                        For Each browseNode1 As BrowseNode In browseNode
+                        Dim browseNodes As BrowseNodes = item.BrowseNodes
+                        Dim browseNodeList As List(Of BrowseNode) = browseNodes.BrowseNode
+                        For Each browseNode As BrowseNode In browseNodeList
                             Console.WriteLine("                        BrowseNode")
-                            If browseNode1.IsSetBrowseNodeId() Then
+                            If browseNode.IsSetBrowseNodeId() Then
                                 Console.WriteLine("                            BrowseNodeId")
-                                Console.WriteLine("                                {0}", browseNode1.BrowseNodeId)
+                                Console.WriteLine("                                {0}", browseNode.BrowseNodeId)
                             End If
-                            If browseNode1.IsSetName() Then
+                            If browseNode.IsSetName() Then
                                 Console.WriteLine("                            Name")
-                                Console.WriteLine("                                {0}", browseNode1.Name)
+                                Console.WriteLine("                                {0}", browseNode.Name)
                             End If
-                            If browseNode1.IsSetIsCategoryRoot() Then
+                            If browseNode.IsSetIsCategoryRoot() Then
                                 Console.WriteLine("                            IsCategoryRoot")
-                                Console.WriteLine("                                {0}", browseNode1.IsCategoryRoot)
+                                Console.WriteLine("                                {0}", browseNode.IsCategoryRoot)
                             End If
-                            If browseNode1.IsSetProperties() Then
+                            If browseNode.IsSetProperties() Then
                                 Console.WriteLine("                            Properties")
-                                Dim properties As BrowseNodeProperties = browseNode1.Properties
-                                Dim [property] As List(Of [Property]) = properties.Property
-                                For Each property1 As [Property] In [property]
+                                Dim properties As BrowseNodeProperties = browseNode.Properties
+                                Dim propertyList As List(Of [Property]) = properties.Property
+                                For Each [property] As [Property] In propertyList
                                     Console.WriteLine("                                Property")
-                                    If property1.IsSetName() Then
+                                    If [property].IsSetName() Then
                                         Console.WriteLine("                                    Name")
-                                        Console.WriteLine("                                        {0}", property1.Name)
+                                        Console.WriteLine("                                        {0}", [property].Name)
                                     End If
-                                    If property1.IsSetValue() Then
+                                    If [property].IsSetValue() Then
                                         Console.WriteLine("                                    Value")
-                                        Console.WriteLine("                                        {0}", property1.Value)
+                                        Console.WriteLine("                                        {0}", [property].Value)
                                     End If
-                                Next property1
+                                Next [property]
                             End If
-                            If browseNode1.IsSetChildren() Then
+                            If browseNode.IsSetChildren() Then
                                 Console.WriteLine("                            Children")
-                                Dim children As BrowseNodeChildren = browseNode1.Children
+                                Dim children As BrowseNodeChildren = browseNode.Children
                             End If
-                            If browseNode1.IsSetAncestors() Then
+                            If browseNode.IsSetAncestors() Then
                                 Console.WriteLine("                            Ancestors")
-                                Dim ancestors As BrowseNodeAncestors = browseNode1.Ancestors
+                                Dim ancestors As BrowseNodeAncestors = browseNode.Ancestors
                             End If
-                            If browseNode1.IsSetTopSellers() Then
+                            If browseNode.IsSetTopSellers() Then
                                 Console.WriteLine("                            TopSellers")
-                                Dim topSellers As TopSellers = browseNode1.TopSellers
-                                Dim topSeller As List(Of TopSeller) = topSellers.TopSeller
-                                For Each topSeller1 As TopSeller In topSeller
+                                Dim topSellers As TopSellers = browseNode.TopSellers
+                                Dim topSellerList As List(Of TopSeller) = topSellers.TopSeller
+                                For Each topSeller As TopSeller In topSellerList
                                     Console.WriteLine("                                TopSeller")
-                                    If topSeller1.IsSetASIN() Then
+                                    If topSeller.IsSetASIN() Then
                                         Console.WriteLine("                                    ASIN")
-                                        Console.WriteLine("                                        {0}", topSeller1.ASIN)
+                                        Console.WriteLine("                                        {0}", topSeller.ASIN)
                                     End If
-                                    If topSeller1.IsSetTitle() Then
+                                    If topSeller.IsSetTitle() Then
                                         Console.WriteLine("                                    Title")
-                                        Console.WriteLine("                                        {0}", topSeller1.Title)
+                                        Console.WriteLine("                                        {0}", topSeller.Title)
                                     End If
-                                Next topSeller1
+                                Next topSeller
                             End If
-                            If browseNode1.IsSetNewReleases() Then
+                            If browseNode.IsSetNewReleases() Then
                                 Console.WriteLine("                            NewReleases")
-                                Dim newReleases As NewReleases = browseNode1.NewReleases
-                                Dim newRelease As List(Of NewRelease) = newReleases.NewRelease
-                                For Each newRelease1 As NewRelease In newRelease
+                                Dim newReleases As NewReleases = browseNode.NewReleases
+                                Dim newReleaseList As List(Of NewRelease) = newReleases.NewRelease
+                                For Each newRelease As NewRelease In newReleaseList
                                     Console.WriteLine("                                NewRelease")
-                                    If newRelease1.IsSetASIN() Then
+                                    If newRelease.IsSetASIN() Then
                                         Console.WriteLine("                                    ASIN")
-                                        Console.WriteLine("                                        {0}", newRelease1.ASIN)
+                                        Console.WriteLine("                                        {0}", newRelease.ASIN)
                                     End If
-                                    If newRelease1.IsSetTitle() Then
+                                    If newRelease.IsSetTitle() Then
                                         Console.WriteLine("                                    Title")
-                                        Console.WriteLine("                                        {0}", newRelease1.Title)
+                                        Console.WriteLine("                                        {0}", newRelease.Title)
                                     End If
-                                Next newRelease1
+                                Next newRelease
                             End If
-                        Next browseNode1
+                        Next browseNode
                     End If
-                    If item1.IsSetSearchInside() Then
+                    If item.IsSetSearchInside() Then
                         Console.WriteLine("                    SearchInside")
-                        Dim searchInside As SearchInside = item1.SearchInside
+                        Dim searchInside As SearchInside = item.SearchInside
                         If searchInside.IsSetTotalExcerpts() Then
                             Console.WriteLine("                        TotalExcerpts")
                             Console.WriteLine("                            {0}", searchInside.TotalExcerpts)
@@ -3825,25 +3825,25 @@ Partial Public Class SimilarityLookupSample
                             End If
                         End If
                     End If
-                    If item1.IsSetListmaniaLists() Then
+                    If item.IsSetListmaniaLists() Then
                         Console.WriteLine("                    ListmaniaLists")
-                        Dim listmaniaLists As ListmaniaLists = item1.ListmaniaLists
-                        Dim listmaniaList As List(Of ListmaniaList) = listmaniaLists.ListmaniaList
-                        For Each listmaniaList1 As ListmaniaList In listmaniaList
+                        Dim listmaniaLists As ListmaniaLists = item.ListmaniaLists
+                        Dim listmaniaListList As List(Of ListmaniaList) = listmaniaLists.ListmaniaList
+                        For Each listmaniaList As ListmaniaList In listmaniaListList
                             Console.WriteLine("                        ListmaniaList")
-                            If listmaniaList1.IsSetListId() Then
+                            If listmaniaList.IsSetListId() Then
                                 Console.WriteLine("                            ListId")
-                                Console.WriteLine("                                {0}", listmaniaList1.ListId)
+                                Console.WriteLine("                                {0}", listmaniaList.ListId)
                             End If
-                            If listmaniaList1.IsSetListName() Then
+                            If listmaniaList.IsSetListName() Then
                                 Console.WriteLine("                            ListName")
-                                Console.WriteLine("                                {0}", listmaniaList1.ListName)
+                                Console.WriteLine("                                {0}", listmaniaList.ListName)
                             End If
-                        Next listmaniaList1
+                        Next listmaniaList
                     End If
-                    If item1.IsSetTags() Then
+                    If item.IsSetTags() Then
                         Console.WriteLine("                    Tags")
-                        Dim tags As Tags = item1.Tags
+                        Dim tags As Tags = item.Tags
                         If tags.IsSetDistinctTags() Then
                             Console.WriteLine("                        DistinctTags")
                             Console.WriteLine("                            {0}", tags.DistinctTags)
@@ -3900,32 +3900,32 @@ Partial Public Class SimilarityLookupSample
                                 Console.WriteLine("                                {0}", lastTagging.Time)
                             End If
                         End If
-                        Dim tag As List(Of Tag) = tags.Tag
-                        For Each tag1 As Tag In tag
+                        Dim tagList As List(Of Tag) = tags.Tag
+                        For Each tag As Tag In tagList
                             Console.WriteLine("                        Tag")
-                            If tag1.IsSetName() Then
+                            If tag.IsSetName() Then
                                 Console.WriteLine("                            Name")
-                                Console.WriteLine("                                {0}", tag1.Name)
+                                Console.WriteLine("                                {0}", tag.Name)
                             End If
-                            If tag1.IsSetTagType() Then
+                            If tag.IsSetTagType() Then
                                 Console.WriteLine("                            TagType")
-                                Console.WriteLine("                                {0}", tag1.TagType)
+                                Console.WriteLine("                                {0}", tag.TagType)
                             End If
-                            If tag1.IsSetDistinctItems() Then
+                            If tag.IsSetDistinctItems() Then
                                 Console.WriteLine("                            DistinctItems")
-                                Console.WriteLine("                                {0}", tag1.DistinctItems)
+                                Console.WriteLine("                                {0}", tag.DistinctItems)
                             End If
-                            If tag1.IsSetDistinctUsers() Then
+                            If tag.IsSetDistinctUsers() Then
                                 Console.WriteLine("                            DistinctUsers")
-                                Console.WriteLine("                                {0}", tag1.DistinctUsers)
+                                Console.WriteLine("                                {0}", tag.DistinctUsers)
                             End If
-                            If tag1.IsSetTotalUsages() Then
+                            If tag.IsSetTotalUsages() Then
                                 Console.WriteLine("                            TotalUsages")
-                                Console.WriteLine("                                {0}", tag1.TotalUsages)
+                                Console.WriteLine("                                {0}", tag.TotalUsages)
                             End If
-                            If tag1.IsSetFirstTagging() Then
+                            If tag.IsSetFirstTagging() Then
                                 Console.WriteLine("                            FirstTagging")
-                                Dim firstTagging As Tagging = tag1.FirstTagging
+                                Dim firstTagging As Tagging = tag.FirstTagging
                                 If firstTagging.IsSetName() Then
                                     Console.WriteLine("                                Name")
                                     Console.WriteLine("                                    {0}", firstTagging.Name)
@@ -3943,9 +3943,9 @@ Partial Public Class SimilarityLookupSample
                                     Console.WriteLine("                                    {0}", firstTagging.Time)
                                 End If
                             End If
-                            If tag1.IsSetLastTagging() Then
+                            If tag.IsSetLastTagging() Then
                                 Console.WriteLine("                            LastTagging")
-                                Dim lastTagging As Tagging = tag1.LastTagging
+                                Dim lastTagging As Tagging = tag.LastTagging
                                 If lastTagging.IsSetName() Then
                                     Console.WriteLine("                                Name")
                                     Console.WriteLine("                                    {0}", lastTagging.Name)
@@ -3963,20 +3963,20 @@ Partial Public Class SimilarityLookupSample
                                     Console.WriteLine("                                    {0}", lastTagging.Time)
                                 End If
                             End If
-                            Dim taggedItems As List(Of TaggedItems) = tag1.TaggedItems
-                            For Each taggedItems1 As TaggedItems In taggedItems
+                            Dim taggedItemsList As List(Of TaggedItems) = tag.TaggedItems
+                            For Each taggedItems As TaggedItems In taggedItemsList
                                 Console.WriteLine("                            TaggedItems")
-                                If taggedItems1.IsSetDistinctUsers() Then
+                                If taggedItems.IsSetDistinctUsers() Then
                                     Console.WriteLine("                                DistinctUsers")
-                                    Console.WriteLine("                                    {0}", taggedItems1.DistinctUsers)
+                                    Console.WriteLine("                                    {0}", taggedItems.DistinctUsers)
                                 End If
-                                If taggedItems1.IsSetTotalUsages() Then
+                                If taggedItems.IsSetTotalUsages() Then
                                     Console.WriteLine("                                TotalUsages")
-                                    Console.WriteLine("                                    {0}", taggedItems1.TotalUsages)
+                                    Console.WriteLine("                                    {0}", taggedItems.TotalUsages)
                                 End If
-                                If taggedItems1.IsSetFirstTagging() Then
+                                If taggedItems.IsSetFirstTagging() Then
                                     Console.WriteLine("                                FirstTagging")
-                                    Dim firstTagging As Tagging = taggedItems1.FirstTagging
+                                    Dim firstTagging As Tagging = taggedItems.FirstTagging
                                     If firstTagging.IsSetName() Then
                                         Console.WriteLine("                                    Name")
                                         Console.WriteLine("                                        {0}", firstTagging.Name)
@@ -3994,9 +3994,9 @@ Partial Public Class SimilarityLookupSample
                                         Console.WriteLine("                                        {0}", firstTagging.Time)
                                     End If
                                 End If
-                                If taggedItems1.IsSetLastTagging() Then
+                                If taggedItems.IsSetLastTagging() Then
                                     Console.WriteLine("                                LastTagging")
-                                    Dim lastTagging As Tagging = taggedItems1.LastTagging
+                                    Dim lastTagging As Tagging = taggedItems.LastTagging
                                     If lastTagging.IsSetName() Then
                                         Console.WriteLine("                                    Name")
                                         Console.WriteLine("                                        {0}", lastTagging.Name)
@@ -4014,13 +4014,13 @@ Partial Public Class SimilarityLookupSample
                                         Console.WriteLine("                                        {0}", lastTagging.Time)
                                     End If
                                 End If
-                            Next taggedItems1
-                            Dim taggedListmaniaLists As List(Of TaggedListmaniaLists) = tag1.TaggedListmaniaLists
-                            For Each taggedListmaniaLists1 As TaggedListmaniaLists In taggedListmaniaLists
+                            Next taggedItems
+                            Dim taggedListmaniaListsList As List(Of TaggedListmaniaLists) = tag.TaggedListmaniaLists
+                            For Each taggedListmaniaLists As TaggedListmaniaLists In taggedListmaniaListsList
                                 Console.WriteLine("                            TaggedListmaniaLists")
-                                If taggedListmaniaLists1.IsSetList() Then
+                                If taggedListmaniaLists.IsSetList() Then
                                     Console.WriteLine("                                List")
-                                    Dim taggedList As List = taggedListmaniaLists1.List
+                                    Dim taggedList As List = taggedListmaniaLists.List
                                     If taggedList.IsSetListId() Then
                                         Console.WriteLine("                                    ListId")
                                         Console.WriteLine("                                        {0}", taggedList.ListId)
@@ -4034,10 +4034,10 @@ Partial Public Class SimilarityLookupSample
                                         Console.WriteLine("                                        {0}", taggedList.RegistryNumber)
                                     End If
                                 End If
-                            Next taggedListmaniaLists1
-                        Next tag1
+                            Next taggedListmaniaLists
+                        Next tag
                     End If
-                Next item1
+                Next item
             Next items
 
         Catch ex As AmazonECSException
