@@ -46,62 +46,62 @@ Public Class HelpSample
             ' groups.
             Dim informationList As List(Of Information)
             informationList = response.Information
-            For Each information_ As Information In informationList
+            For Each information As Information In informationList
                 Console.WriteLine("            Information")
                 Dim operationInformationList As List(Of OperationInformation)
-                operationInformationList = information_.OperationInformation
-                For Each operationInformation_ As OperationInformation In operationInformationList
+                operationInformationList = information.OperationInformation
+                For Each operationInformation As OperationInformation In operationInformationList
                     Console.WriteLine("                OperationInformation")
-                    If operationInformation_.IsSetName Then
+                    If operationInformation.IsSetName Then
                         Console.WriteLine("                    Name")
-                        Console.WriteLine("                        {0}", operationInformation_.Name)
+                        Console.WriteLine("                        {0}", operationInformation.Name)
                     End If
-                    If operationInformation_.IsSetDescription Then
+                    If operationInformation.IsSetDescription Then
                         Console.WriteLine("                    Description")
-                        Console.WriteLine("                        {0}", operationInformation_.Description)
+                        Console.WriteLine("                        {0}", operationInformation.Description)
                     End If
                     ' Required and available parameters go under separate labels, so the reader
                     ' can tell which ones a request must carry.
-                    If operationInformation_.IsSetRequiredParameters Then
+                    If operationInformation.IsSetRequiredParameters Then
                         Console.WriteLine("                    RequiredParameters")
-                        Dim required As RequiredParameters = operationInformation_.RequiredParameters
-                        Dim parameter As List(Of String)
-                        parameter = required.Parameter
-                        For Each parameter_ As String In parameter
+                        Dim required As RequiredParameters = operationInformation.RequiredParameters
+                        Dim parameterList As List(Of String)
+                        parameterList = required.Parameter
+                        For Each parameter As String In parameterList
                             Console.WriteLine("                        Parameter")
-                            Console.WriteLine("                            {0}", parameter_)
+                            Console.WriteLine("                            {0}", parameter)
                         Next
                     End If
-                    If operationInformation_.IsSetAvailableParameters Then
+                    If operationInformation.IsSetAvailableParameters Then
                         Console.WriteLine("                    AvailableParameters")
-                        Dim available As AvailableParameters = operationInformation_.AvailableParameters
+                        Dim available As AvailableParameters = operationInformation.AvailableParameters
                         ' This name is declared inside its own If block, so it can be reused in
                         ' the sibling blocks without clashing.
-                        Dim parameter As List(Of String)
-                        parameter = available.Parameter
-                        For Each parameter_ As String In parameter
+                        Dim parameterList As List(Of String)
+                        parameterList = available.Parameter
+                        For Each parameter As String In parameterList
                             Console.WriteLine("                        Parameter")
-                            Console.WriteLine("                            {0}", parameter_)
+                            Console.WriteLine("                            {0}", parameter)
                         Next
                     End If
-                    If operationInformation_.IsSetDefaultResponseGroups Then
+                    If operationInformation.IsSetDefaultResponseGroups Then
                         Console.WriteLine("                    DefaultResponseGroups")
-                        Dim defaultGroups As DefaultResponseGroups = operationInformation_.DefaultResponseGroups
-                        Dim responseGroup As List(Of String)
-                        responseGroup = defaultGroups.ResponseGroup
-                        For Each responseGroup_ As String In responseGroup
+                        Dim defaultGroups As DefaultResponseGroups = operationInformation.DefaultResponseGroups
+                        Dim responseGroupList As List(Of String)
+                        responseGroupList = defaultGroups.ResponseGroup
+                        For Each responseGroup As String In responseGroupList
                             Console.WriteLine("                        ResponseGroup")
-                            Console.WriteLine("                            {0}", responseGroup_)
+                            Console.WriteLine("                            {0}", responseGroup)
                         Next
                     End If
-                    If operationInformation_.IsSetAvailableResponseGroups Then
+                    If operationInformation.IsSetAvailableResponseGroups Then
                         Console.WriteLine("                    AvailableResponseGroups")
-                        Dim availableGroups As AvailableResponseGroups = operationInformation_.AvailableResponseGroups
-                        Dim responseGroup As List(Of String)
-                        responseGroup = availableGroups.ResponseGroup
-                        For Each responseGroup_ As String In responseGroup
+                        Dim availableGroups As AvailableResponseGroups = operationInformation.AvailableResponseGroups
+                        Dim responseGroupList As List(Of String)
+                        responseGroupList = availableGroups.ResponseGroup
+                        For Each responseGroup As String In responseGroupList
                             Console.WriteLine("                        ResponseGroup")
-                            Console.WriteLine("                            {0}", responseGroup_)
+                            Console.WriteLine("                            {0}", responseGroup)
                         Next
                     End If
                 Next
@@ -109,36 +109,36 @@ Public Class HelpSample
                 ' Response groups are listed only after every operation in the same Information
                 ' block has been printed.
                 Dim responseGroupInformationList As List(Of ResponseGroupInformation)
-                responseGroupInformationList = information_.ResponseGroupInformation
-                For Each responseGroupInformation_ As ResponseGroupInformation In responseGroupInformationList
+                responseGroupInformationList = information.ResponseGroupInformation
+                For Each responseGroupInformation As ResponseGroupInformation In responseGroupInformationList
                     Console.WriteLine("                ResponseGroupInformation")
-                    If responseGroupInformation_.IsSetName Then
+                    If responseGroupInformation.IsSetName Then
                         Console.WriteLine("                    Name")
-                        Console.WriteLine("                        {0}", responseGroupInformation_.Name)
+                        Console.WriteLine("                        {0}", responseGroupInformation.Name)
                     End If
-                    If responseGroupInformation_.IsSetCreationDate Then
+                    If responseGroupInformation.IsSetCreationDate Then
                         Console.WriteLine("                    CreationDate")
                         ' The date is written with the default formatting of the format string.
-                        Console.WriteLine("                        {0}", responseGroupInformation_.CreationDate)
+                        Console.WriteLine("                        {0}", responseGroupInformation.CreationDate)
                     End If
-                    If responseGroupInformation_.IsSetValidOperations Then
+                    If responseGroupInformation.IsSetValidOperations Then
                         Console.WriteLine("                    ValidOperations")
-                        Dim validOperations As ResponseGroupValidOperations = responseGroupInformation_.ValidOperations
-                        Dim operation As List(Of String)
-                        operation = validOperations.Operation
-                        For Each operation_ As String In operation
+                        Dim validOperations As ResponseGroupValidOperations = responseGroupInformation.ValidOperations
+                        Dim operationList As List(Of String)
+                        operationList = validOperations.Operation
+                        For Each operation As String In operationList
                             Console.WriteLine("                        Operation")
-                            Console.WriteLine("                            {0}", operation_)
+                            Console.WriteLine("                            {0}", operation)
                         Next
                     End If
-                    If responseGroupInformation_.IsSetElements Then
+                    If responseGroupInformation.IsSetElements Then
                         Console.WriteLine("                    Elements")
-                        Dim elements As ResponseGroupElements = responseGroupInformation_.Elements
-                        Dim element As List(Of String)
-                        element = elements.Element
-                        For Each element_ As String In element
+                        Dim elements As ResponseGroupElements = responseGroupInformation.Elements
+                        Dim elementList As List(Of String)
+                        elementList = elements.Element
+                        For Each element As String In elementList
                             Console.WriteLine("                        Element")
-                            Console.WriteLine("                            {0}", element_)
+                            Console.WriteLine("                            {0}", element)
                         Next
                     End If
                 Next
