@@ -168,7 +168,7 @@ Public Class frmlinkgenerator
     End Sub
 
 
-    Private Sub LllDirektlink_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles llDirektlink.LinkClicked
+    Private Sub llDirektlink_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles llDirektlink.LinkClicked
 
         Try
             VisitLink()
