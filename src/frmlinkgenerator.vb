@@ -143,9 +143,7 @@ Public Class frmlinkgenerator
     ''' </summary>
     Private Sub btnKopieren_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnKopieren.Click
         Try
-            Dim KopiereneinesObjektes As String
-            KopiereneinesObjektes = Me.txturl.Text
-            My.Computer.Clipboard.SetText(KopiereneinesObjektes)
+            My.Computer.Clipboard.SetText(Me.txturl.Text)
         Catch einFehler As Exception
             MessageBox.Show("Link kann nicht in die Zwischenablage eingefügt werden.", "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -159,9 +157,7 @@ Public Class frmlinkgenerator
     Private Sub btnBildlinkKopieren_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBildlinkKopieren.Click
 
         Try
-            Dim KopiereneinesObjektes As String
-            KopiereneinesObjektes = Me.txtBildlink.Text
-            My.Computer.Clipboard.SetText(KopiereneinesObjektes)
+            My.Computer.Clipboard.SetText(Me.txtBildlink.Text)
         Catch einFehler As Exception
             MessageBox.Show("Bildlink kann nicht in die Zwischenablage eingefügt werden.", "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -193,9 +189,7 @@ Public Class frmlinkgenerator
 
     Private Sub btnhtmlkopieren_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnhtmlkopieren.Click
         Try
-            Dim KopiereneinesObjektes As String
-            KopiereneinesObjektes = Me.txthtml.Text
-            My.Computer.Clipboard.SetText(KopiereneinesObjektes)
+            My.Computer.Clipboard.SetText(Me.txthtml.Text)
         Catch einFehler As Exception
             MessageBox.Show("HTML-Link kann nicht in die Zwischenablage eingefügt werden.", "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
